@@ -11,5 +11,7 @@ Friend Enum ZipMode
     <Obsolete("Use `RawZipAndAes`.")> LegacyZipAndAes = 2
 #Enable Warning BC40000 ' Type or member is obsolete
     ZipAndAes = 3
+    RawZip = 4
+    RawZipAndAes = 5
 End Enum
 End Namespace
